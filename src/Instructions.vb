@@ -1,0 +1,3 @@
+Public Class Instructions
+
+End Class
