@@ -15,7 +15,8 @@ Public Class Form1
         ' The match is on the exact text, not on a parsed number. "07", " 7", "+7", or "7"
         ' followed by a line break fit no branch; TextBox1 is multiline, so pressing Enter adds a
         ' line break. Empty text, letters and values above 255 fit no branch either, and TextBox2
-        ' then keeps whatever it showed before.
+        ' is emptied first so that it then stays empty rather than showing the previous result.
+        TextBox2.Text = ""
         If TextBox1.Text = "0" Then
             ' Every result keeps all eight digits, zeros on the left included, so 0 shows as two
             ' groups of zeros rather than a single 0.
@@ -793,7 +794,7 @@ Public Class Form1
             TextBox2.Text = "1111 1110"
         End If
         ' 255 is the largest value eight bits can hold, all ones. "256" and above have no entry
-        ' and leave the output as it was.
+        ' and leave the output empty.
         If TextBox1.Text = "255" Then
             TextBox2.Text = "1111 1111"
         End If

@@ -17,7 +17,7 @@ Partial Class Instructions
         Me.Label1.Size = New System.Drawing.Size(360, 104)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Type a whole number from 0 to 255 in the Decimal box and click Convert. The Binary box shows its eight binary digits as two groups of four." & _
-            vbCrLf & vbCrLf & "Other text (a leading zero or space, a line break, letters, numbers above 255) leaves the Binary box as it was."
+            vbCrLf & vbCrLf & "Other text (a leading zero or space, a line break, letters, numbers above 255) leaves the Binary box empty."
         '
         'Instructions
         '

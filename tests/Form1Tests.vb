@@ -17,13 +17,14 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub TextWithNoEntryLeavesBinaryAsItWas()
+    <Theory>
+    <InlineData("256")>
+    <InlineData("172" & vbCrLf)>
+    Public Sub TextWithNoEntryEmptiesBinaryAfterAConversion(decimalText As String)
         Using form As New Form1()
             form.Show()
             Convert(form, "172")
-            Assert.Equal("1010 1100", Convert(form, "256"))
-            Assert.Equal("1010 1100", Convert(form, ""))
+            Assert.Equal("", Convert(form, decimalText))
         End Using
     End Sub
 
