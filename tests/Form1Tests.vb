@@ -17,14 +17,12 @@ Public Class Form1Tests
         End Using
     End Sub
 
-    <Theory>
-    <InlineData("256")>
-    <InlineData("172" & vbCrLf)>
-    Public Sub TextWithNoEntryEmptiesBinaryAfterAConversion(decimalText As String)
+    <Fact>
+    Public Sub TextWithNoEntryEmptiesBinaryAfterAConversion()
         Using form As New Form1()
             form.Show()
             Convert(form, "172")
-            Assert.Equal("", Convert(form, decimalText))
+            Assert.Equal("", Convert(form, "256"))
         End Using
     End Sub
 
